@@ -66,6 +66,20 @@ Partial Public Class FSXForm
     End Sub
 
     ''' <summary>
+    ''' Runs while playing: the main box shows the stopwatch time scaled to the play rate, and the
+    ''' two player boxes their positions.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+
+        millisec = stopWatch.ElapsedMilliseconds
+        displayPos0 = millisec / 1000.0 * stopWatchKeisu
+        DisplayTimeToText0()
+        DisplayTimeToText1()
+        DisplayTimeToText2()
+
+    End Sub
+
+    ''' <summary>
     ''' Keeps the left time box current when the player reports a position change, including while
     ''' paused.
     ''' </summary>
