@@ -25,4 +25,39 @@ Public Class PlayTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PlayAndPauseDriveBothPlayersAtTheChosenRate()
+        Using form = OpenForm()
+            Dim left = form.AxWindowsMediaPlayer1, right = form.AxWindowsMediaPlayer2
+            left.URL = VideoFile("run1.mp4")
+            right.URL = VideoFile("run2.mp4")
+
+            form.ButtonPlay.PerformClick()
+            Assert.Equal({1.0, 1.0}, {left.settings.rate, right.settings.rate})
+            Assert.Equal("", form.RateEnabled.Text)
+            Pump(200)
+            form.ButtonPlay.PerformClick()
+            Assert.Equal("PLAY", form.ButtonPlay.Text)
+            Assert.Equal(form.FormatTime(left.Ctlcontrols.currentPosition), CDbl(form.TimeTextBox1.Text))
+            Assert.Equal(form.FormatTime(right.Ctlcontrols.currentPosition), CDbl(form.TimeTextBox2.Text))
+            Assert.InRange(left.Ctlcontrols.currentPosition, 0.15, 1.0)
+
+            form.RadioButton2.Checked = True
+            form.ButtonPlay.PerformClick()
+            Assert.Equal({0.5, 0.5}, {left.settings.rate, right.settings.rate})
+            Assert.Equal("PAUSE", form.ButtonPlay.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APlayerWithoutAFileKeepsBothAtNormalRate()
+        Using form = OpenForm()
+            form.AxWindowsMediaPlayer1.URL = VideoFile("run1.mp4")
+            form.RadioButton2.Checked = True
+            form.ButtonPlay.PerformClick()
+            Assert.Equal({1.0, 1.0}, {form.AxWindowsMediaPlayer1.settings.rate, form.AxWindowsMediaPlayer2.settings.rate})
+            Assert.Equal("スロー再生不能File", form.RateEnabled.Text)
+        End Using
+    End Sub
+
 End Class
