@@ -49,7 +49,11 @@ Module Ui
     Function ChooseFile(path As String) As Action(Of Form)
         Return Sub(dialog)
                    If path IsNot Nothing Then
-                       FindAll(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                       Dim name = FindAll(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                       ' The dialog may start at a folder that no longer exists: take it to the file's folder first.
+                       name.Text = IO.Path.GetDirectoryName(path)
+                       FindAll(Of Button)(dialog).First(Function(b) b.Text = "Open").PerformClick()
+                       name.Text = path
                    End If
                    FindAll(Of Button)(dialog).First(Function(b) b.Text = If(path Is Nothing, "Cancel", "Open")).PerformClick()
                End Sub
