@@ -75,9 +75,12 @@ Module Ui
         Return found
     End Function
 
-    ''' <summary>A file that the open-file dialog can choose.</summary>
+    ''' <summary>
+    ''' A file that the open-file dialog can choose, in a folder of its own that holds no pictures: the dialog
+    ''' draws a folder's image files on a thread that can lock it up when it changes folder or closes.
+    ''' </summary>
     Function VideoFile(name As String) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        Dim path = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "FSX.Tests")).FullName, name)
         IO.File.WriteAllText(path, "")
         Return path
     End Function
