@@ -205,8 +205,9 @@ Partial Public Class FSXForm
                 ' Shows only the file name after the last backslash, as for the left video.
                 GroupBox2.Text = filename2.Substring(filename2.LastIndexOf("\") + 1)
             End If
-            ofd.Dispose()
         End If
+        ' Disposed whether the dialog was shown or not.
+        ofd.Dispose()
 
         AxWindowsMediaPlayer2.stretchToFit = True
 
