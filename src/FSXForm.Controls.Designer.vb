@@ -46,11 +46,11 @@ Partial Class FSXForm
     Friend WithEvents RateEnabled As System.Windows.Forms.Label
     Friend WithEvents ToolStripHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripHelpVersion As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripFileAppClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripFile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Control1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Control2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripFileAppClose As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButtonOpenFile1 As System.Windows.Forms.Button
     Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

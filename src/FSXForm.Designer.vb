@@ -11,11 +11,11 @@ Partial Class FSXForm
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.ToolStripFileAppClose = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripFile = New System.Windows.Forms.ToolStripMenuItem()
         Me.開くToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Control1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Control2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripFileAppClose = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripHelp = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripHelpVersion = New System.Windows.Forms.ToolStripMenuItem()
         Me.AxWindowsMediaPlayer1 = New AxWMPLib.AxWindowsMediaPlayer()
@@ -145,19 +145,19 @@ Partial Class FSXForm
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripFileAppClose, Me.ToolStripHelp})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripFile, Me.ToolStripHelp})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(884, 26)
         Me.MenuStrip1.TabIndex = 8
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'ToolStripFileAppClose
+        'ToolStripFile
         '
-        Me.ToolStripFileAppClose.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.開くToolStripMenuItem, Me.ToolStripMenuItem})
-        Me.ToolStripFileAppClose.Name = "ToolStripFileAppClose"
-        Me.ToolStripFileAppClose.Size = New System.Drawing.Size(68, 22)
-        Me.ToolStripFileAppClose.Text = "ファイル"
+        Me.ToolStripFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.開くToolStripMenuItem, Me.ToolStripFileAppClose})
+        Me.ToolStripFile.Name = "ToolStripFile"
+        Me.ToolStripFile.Size = New System.Drawing.Size(68, 22)
+        Me.ToolStripFile.Text = "ファイル"
         '
         '開くToolStripMenuItem
         '
@@ -178,11 +178,11 @@ Partial Class FSXForm
         Me.Control2ToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
         Me.Control2ToolStripMenuItem.Text = "Control2"
         '
-        'ToolStripMenuItem
+        'ToolStripFileAppClose
         '
-        Me.ToolStripMenuItem.Name = "ToolStripMenuItem"
-        Me.ToolStripMenuItem.Size = New System.Drawing.Size(208, 22)
-        Me.ToolStripMenuItem.Text = "アプリケーションの終了"
+        Me.ToolStripFileAppClose.Name = "ToolStripFileAppClose"
+        Me.ToolStripFileAppClose.Size = New System.Drawing.Size(208, 22)
+        Me.ToolStripFileAppClose.Text = "アプリケーションの終了"
         '
         'ToolStripHelp
         '

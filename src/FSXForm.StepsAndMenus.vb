@@ -363,7 +363,7 @@ Partial Public Class FSXForm
     ''' Close raises the form's closing events, so closing from this menu item goes through the same
     ''' path as the window's close button.
     ''' </summary>
-    Private Sub ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem.Click
+    Private Sub ToolStripFileAppClose_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripFileAppClose.Click
         Close()
     End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class MenuTests
     <Fact>
     Public Sub ExitClosesTheWindow()
         Using form = OpenForm()
-            form.ToolStripMenuItem.PerformClick()
+            form.ToolStripFileAppClose.PerformClick()
             Assert.True(form.IsDisposed)
         End Using
     End Sub
